@@ -7,7 +7,7 @@ Partial Public Class frmBrewCalc
     Inherits System.Windows.Forms.Form
 
 #Region "Main form"
-    Private Sub frmBrewCalc_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmBrewCalc_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim ini As String = "Brewfriend.ini"
         Dim IniFile As FileStream
         IniFile = New FileStream(IniFilePath & "\" & ini, FileMode.Create, FileAccess.Write, FileShare.Write)
@@ -63,7 +63,7 @@ Partial Public Class frmBrewCalc
         IniWriter.Close()
     End Sub
 
-    Private Sub frmBrewCalc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmBrewCalc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Set first because other code reaches the form through f, for example f.txtLossTrub in
         ' TabWaterNeeded_Enter.
         f = Me

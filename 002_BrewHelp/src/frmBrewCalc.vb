@@ -30,6 +30,19 @@ Partial Public Class frmBrewCalc
     Friend WithEvents chkOnTop As CheckBox
 
     ''' <summary>
+    ''' The settings, kettle, EBC and About files sit beside the program. The paths are set before
+    ''' InitializeComponent, because setting txtNedstik there already reads the kettle file.
+    ''' </summary>
+    Public Sub New()
+        IniFilePath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
+        IniFile = IO.Path.Combine(IniFilePath, "Brewfriend.ini")
+        KettlePath = IO.Path.Combine(IniFilePath, "Kettle.txt")
+        AboutPath = IO.Path.Combine(IniFilePath, "About.htm")
+        EBCcalculatorPath = IO.Path.Combine(IniFilePath, "EBCcalculator.txt")
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>
     ''' Dim at class level declares Private fields, visible in every partial part of frmBrewCalc but
     ''' not outside the class. String fields hold Nothing until assigned, so reading one before it
     ''' is set yields Nothing rather than a path.
