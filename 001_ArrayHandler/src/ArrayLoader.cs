@@ -93,9 +93,10 @@ namespace ArrayHandler
                 OpenFileDialogs.Filter = this.Filter;
                 OpenFileDialogs.InitialDirectory = this.InitialDirectory;
 
-                // Cancelling returns with the1dArray unchanged, so callers cannot tell a cancel
-                // from a reload of the same data.
-                if (OpenFileDialogs.ShowDialog() != DialogResult.OK)
+                // Cancelling returns with the1dArray unchanged; ShowDialog tells a cancel from a
+                // reload of the same data.
+                this.ShowDialog = OpenFileDialogs.ShowDialog();
+                if (this.ShowDialog != DialogResult.OK)
                 {
                     Cursor.Current = Cursors.Default;
                     return;
@@ -131,10 +132,11 @@ namespace ArrayHandler
             this.the1dArray = new string[teller - 1 + 1];
 
             int i = 0;
-            // The reader's buffer is not cleared by this seek, so the second pass relies on the
-            // first having read to the end. Both passes must see the same line count or the fill
-            // loop overruns the array.
+            // A new reader over the rewound stream starts with an empty buffer and skips a
+            // byte-order mark again. Both passes must see the same line count or the fill loop
+            // overruns the array.
             forstelaes.BaseStream.Seek(0, SeekOrigin.Begin);
+            forstelaes = new StreamReader(forstelaes.BaseStream);
             while (!forstelaes.EndOfStream)
             {
                 LaesLinje = forstelaes.ReadLine();
@@ -165,7 +167,8 @@ namespace ArrayHandler
                 OpenFileDialogs.Filter = this.Filter;
                 OpenFileDialogs.InitialDirectory = this.InitialDirectory;
 
-                if (OpenFileDialogs.ShowDialog() != DialogResult.OK)
+                this.ShowDialog = OpenFileDialogs.ShowDialog();
+                if (this.ShowDialog != DialogResult.OK)
                 {
                     Cursor.Current = Cursors.Default;
                     return;
@@ -199,6 +202,8 @@ namespace ArrayHandler
 
             int i = 0;
             forstelaes.BaseStream.Seek(0, SeekOrigin.Begin);
+            forstelaes = new StreamReader(forstelaes.BaseStream);
+            using (forstelaes)
             while (!forstelaes.EndOfStream)
             {
                 LaesLinje = forstelaes.ReadLine();
@@ -235,7 +240,8 @@ namespace ArrayHandler
                 OpenFileDialogs.Filter = this.Filter;
                 OpenFileDialogs.InitialDirectory = this.InitialDirectory;
 
-                if (OpenFileDialogs.ShowDialog() != DialogResult.OK)
+                this.ShowDialog = OpenFileDialogs.ShowDialog();
+                if (this.ShowDialog != DialogResult.OK)
                 {
                     Cursor.Current = Cursors.Default;
                     return;
@@ -269,6 +275,8 @@ namespace ArrayHandler
 
             int i = 0;
             forstelaes.BaseStream.Seek(0, SeekOrigin.Begin);
+            forstelaes = new StreamReader(forstelaes.BaseStream);
+            using (forstelaes)
             while (!forstelaes.EndOfStream)
             {
                 LaesLinje = forstelaes.ReadLine();
@@ -305,7 +313,8 @@ namespace ArrayHandler
                 OpenFileDialogs.Filter = this.Filter;
                 OpenFileDialogs.InitialDirectory = this.InitialDirectory;
 
-                if (OpenFileDialogs.ShowDialog() != DialogResult.OK)
+                this.ShowDialog = OpenFileDialogs.ShowDialog();
+                if (this.ShowDialog != DialogResult.OK)
                 {
                     Cursor.Current = Cursors.Default;
                     return;
@@ -339,6 +348,8 @@ namespace ArrayHandler
 
             int i = 0;
             forstelaes.BaseStream.Seek(0, SeekOrigin.Begin);
+            forstelaes = new StreamReader(forstelaes.BaseStream);
+            using (forstelaes)
             while (!forstelaes.EndOfStream)
             {
                 LaesLinje = forstelaes.ReadLine();
@@ -377,7 +388,8 @@ namespace ArrayHandler
                 OpenFileDialogs.InitialDirectory = this.InitialDirectory;
 
                 // Unlike the other loaders, cancelling here leaves the cursor as it was.
-                if (OpenFileDialogs.ShowDialog() != DialogResult.OK)
+                this.ShowDialog = OpenFileDialogs.ShowDialog();
+                if (this.ShowDialog != DialogResult.OK)
                 {
                     return;
                 }
@@ -410,6 +422,8 @@ namespace ArrayHandler
 
             int i = 0;
             forstelaes.BaseStream.Seek(0, SeekOrigin.Begin);
+            forstelaes = new StreamReader(forstelaes.BaseStream);
+            using (forstelaes)
             while (!forstelaes.EndOfStream)
             {
                 LaesLinje = forstelaes.ReadLine();
@@ -434,7 +448,7 @@ namespace ArrayHandler
         }
 
         /// <summary>
-        /// Only stored; no loader reads or writes this value.
+        /// The result of the last Open dialog that a loader showed.
         /// </summary>
         public DialogResult ShowDialog
         {

@@ -51,9 +51,8 @@ namespace ArrayHandler
         // **************
         public void Save1dArrayToFile()
         {
-            // The dialog is created even when it is not shown.
-            SaveFileDialog SaveFileDialogs = new SaveFileDialog();
-
+            // The dialog is created even when it is not shown, and disposed after the if block.
+            using (SaveFileDialog SaveFileDialogs = new SaveFileDialog())
             if (!SaveWithoutDialogbox)
             {
                 SaveFileDialog genSaveFile = SaveFileDialogs;
@@ -80,6 +79,7 @@ namespace ArrayHandler
                 // Skriv til FilNavn
                 var writer = new StreamWriter(this.FileName);
 
+                using (writer)
                 for (int i = 0, loopTo = the1dOutputArray.GetUpperBound(0); i <= loopTo; i++)
                 {
                     // A null entry writes an empty line.
@@ -100,8 +100,7 @@ namespace ArrayHandler
         // ***************
         public void Save2dArrayToFile()
         {
-            SaveFileDialog SaveFileDialogs = new SaveFileDialog();
-
+            using (SaveFileDialog SaveFileDialogs = new SaveFileDialog())
             if (!SaveWithoutDialogbox)
             {
                 SaveFileDialog genSaveFile = SaveFileDialogs;
@@ -126,6 +125,7 @@ namespace ArrayHandler
                 // Skriv til FilNavn
                 var writer = new StreamWriter(this.FileName);
 
+                using (writer)
                 for (int i = 0, loopTo = the2dOutputArray.GetUpperBound(0); i <= loopTo; i++)
                 {
                     // Null cells become empty text, so a row of two nulls writes just the
@@ -147,8 +147,7 @@ namespace ArrayHandler
         // ***************
         public void Save3dArrayToFile()
         {
-            SaveFileDialog SaveFileDialogs = new SaveFileDialog();
-
+            using (SaveFileDialog SaveFileDialogs = new SaveFileDialog())
             if (!SaveWithoutDialogbox)
             {
                 SaveFileDialog genSaveFile = SaveFileDialogs;
@@ -173,6 +172,7 @@ namespace ArrayHandler
                 // Skriv til FilNavn
                 var writer = new StreamWriter(this.FileName);
 
+                using (writer)
                 for (int i = 0, loopTo = the3dOutputArray.GetUpperBound(0); i <= loopTo; i++)
                 {
                     writer.WriteLine(the3dOutputArray[i, 0] + Separator + the3dOutputArray[i, 1] + Separator + the3dOutputArray[i, 2]);
@@ -191,8 +191,7 @@ namespace ArrayHandler
         // ***************
         public void Save4dArrayToFile()
         {
-            SaveFileDialog SaveFileDialogs = new SaveFileDialog();
-
+            using (SaveFileDialog SaveFileDialogs = new SaveFileDialog())
             if (!SaveWithoutDialogbox)
             {
                 SaveFileDialog genSaveFile = SaveFileDialogs;
@@ -217,6 +216,7 @@ namespace ArrayHandler
                 // Skriv til FilNavn
                 var writer = new StreamWriter(this.FilNavn);
 
+                using (writer)
                 for (int i = 0, loopTo = the4dOutputArray.GetUpperBound(0); i <= loopTo; i++)
                 {
                     writer.WriteLine(the4dOutputArray[i, 0] + Separator + the4dOutputArray[i, 1] + Separator + the4dOutputArray[i, 2] + Separator + the4dOutputArray[i, 3]);
@@ -235,8 +235,7 @@ namespace ArrayHandler
         // ***************
         public void Save5dArrayToFile()
         {
-            SaveFileDialog SaveFileDialogs = new SaveFileDialog();
-
+            using (SaveFileDialog SaveFileDialogs = new SaveFileDialog())
             if (!SaveWithoutDialogbox)
             {
                 SaveFileDialog genSaveFile = SaveFileDialogs;
@@ -260,6 +259,7 @@ namespace ArrayHandler
                 // Skriv til FilNavn
                 var writer = new StreamWriter(this.FileName);
 
+                using (writer)
                 for (int i = 0, loopTo = the5dOutputArray.GetUpperBound(0); i <= loopTo; i++)
                 {
                     // Output matches what Load5dArray splits, as long as no cell contains the

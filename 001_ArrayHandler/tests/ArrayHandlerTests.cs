@@ -1,5 +1,6 @@
 using System;
 using System.IO;
+using System.Text;
 using Xunit;
 
 namespace ArrayHandler.Tests
@@ -54,6 +55,13 @@ namespace ArrayHandler.Tests
                 Assert.Equal(cells, RoundTrip(saver, loader, cells));
             }
             Assert.Equal("r2c0\tr2c1\tr2c2\tr2c3\tr2c4", File.ReadAllLines(file)[2]);
+
+            // A byte-order mark at the start of the file is not part of the first line.
+            File.WriteAllText(file, "one\ttwo\n", new UTF8Encoding(true));
+            loader.Load1dArray();
+            loader.Load2dArray();
+            Assert.Equal("one\ttwo", loader.the1dArray[0]);
+            Assert.Equal("one", loader.the2dArray[0, 0]);
         }
 
         [Fact]
