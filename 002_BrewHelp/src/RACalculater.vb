@@ -2,10 +2,10 @@ Module RACalculater
     'Global declarations for RA Calculator
     Friend Laktol_Conc As Double = 0.8
     ''' <summary>
-    ''' Read once, when the module is first used. The formulas below read the text box directly
-    ''' instead of this field.
+    ''' Read once, when the module is first used; Val gives 0 for an empty or non-numeric box. The
+    ''' formulas below read the text box directly instead of this field.
     ''' </summary>
-    Friend MashWaterAmount As Double = f.txtMashWaterAmount.Text
+    Friend MashWaterAmount As Double = Val(f.txtMashWaterAmount.Text)
 
 
     Friend Adjusted_mEq_acid, RA_from_salts, RA_total As Double
@@ -174,10 +174,11 @@ Module RACalculater
         LacticCharge = LacticAlpha1 + 2 * LacticAlpha2 + 3 * LacticAlpha3
 
         Adjusted_mEq_acid = (Acid_mEq / LacticCharge)
-        ' When the base pH is at or below the target, the field is not reassigned and the earlier
-        ' result is shown again.
+        ' When the base pH is at or below the target, no acid is needed.
         If BaseWaterpH > SpargepH Then
             Laktol_for_spargewater = (f.txtSpargeWaterVolume.Text * (Adjusted_mEq_acid / (11.8)) * 88 / 80) 'The acidity of 0.88% laktol eq. to 11.8meq/g active substance
+        Else
+            Laktol_for_spargewater = 0
         End If
 
     End Function
@@ -260,29 +261,29 @@ Module RACalculater
         Dim Salts_in_Ca_Mash As Double = f.txtMashWaterAmount.Text * f.txtCaMash.Text 'IN mg
         Dim Salts_in_Ca_Sparge As Double = (f.txtSpargeWaterVolume.Text - Tab_Masken) * f.txtCa.Text 'IN mg
         Dim Salts_in_Ca As Double = Salts_in_Ca_Mash + Salts_in_Ca_Sparge 'IN mg
-        ' Total mg divided by the final volume, plus 0.75 times the trub loss added straight on as
-        ' ppm. For example, 2500 mg in 25 L with a loss of 2 gives 101.5.
-        Ca_Beer_Conc = Salts_in_Ca / f.txtFinalVol.Text + (f.txtLossTrub.Text * 0.75) 'Adding in again the amount thats being lost in the whirlpool. That loss is about 75% of the liquid being locked in the HOT and COLD trub
+        ' Total mg divided by the final volume plus 0.75 times the trub loss, the liquid that held
+        ' the same salts. For example, 2500 mg in 25 L with a loss of 2 gives 2500 / 26.5 = 94.3.
+        Ca_Beer_Conc = Salts_in_Ca / (f.txtFinalVol.Text + f.txtLossTrub.Text * 0.75) 'Adding in again the amount thats being lost in the whirlpool. That loss is about 75% of the liquid being locked in the HOT and COLD trub
         Dim Salts_in_Mg_Mash As Double = f.txtMashWaterAmount.Text * f.txtMgMash.Text 'IN mg
         Dim Salts_in_Mg_Sparge As Double = (f.txtSpargeWaterVolume.Text - Tab_Masken) * f.txtMg.Text 'IN mg
         Dim Salts_in_Mg As Double = Salts_in_Mg_Mash + Salts_in_Mg_Sparge 'IN mg
-        Mg_Beer_Conc = Salts_in_Mg / f.txtFinalVol.Text + (f.txtLossTrub.Text * 0.75) 'Adding in again the amount thats being lost in the whirlpool. That loss is about 75% of the liquid being locked in the HOT and COLD trub
+        Mg_Beer_Conc = Salts_in_Mg / (f.txtFinalVol.Text + f.txtLossTrub.Text * 0.75) 'Adding in again the amount thats being lost in the whirlpool. That loss is about 75% of the liquid being locked in the HOT and COLD trub
 
         Dim Salts_in_Cl_Mash As Double = f.txtMashWaterAmount.Text * f.txtClMash.Text 'IN mg
         Dim Salts_in_Cl_Sparge As Double = (f.txtSpargeWaterVolume.Text - Tab_Masken) * f.txtCl.Text 'IN mg
         Dim Salts_in_Cl As Double = Salts_in_Cl_Mash + Salts_in_Cl_Sparge 'IN mg
-        Cl_Beer_Conc = Salts_in_Cl / f.txtFinalVol.Text + (f.txtLossTrub.Text * 0.75) 'Adding in again the amount thats being lost in the whirlpool. That loss is about 75% of the liquid being locked in the HOT and COLD trub
+        Cl_Beer_Conc = Salts_in_Cl / (f.txtFinalVol.Text + f.txtLossTrub.Text * 0.75) 'Adding in again the amount thats being lost in the whirlpool. That loss is about 75% of the liquid being locked in the HOT and COLD trub
 
 
         Dim Salts_in_Na_Mash As Double = f.txtMashWaterAmount.Text * f.txtNaMash.Text 'IN mg
         Dim Salts_in_Na_Sparge As Double = (f.txtSpargeWaterVolume.Text - Tab_Masken) * f.txtNa.Text 'IN mg
         Dim Salts_in_Na As Double = Salts_in_Na_Mash + Salts_in_Na_Sparge 'IN mg
-        Na_Beer_Conc = Salts_in_Na / f.txtFinalVol.Text + (f.txtLossTrub.Text * 0.75) 'Adding in again the amount thats being lost in the whirlpool. That loss is about 75% of the liquid being locked in the HOT and COLD trub
+        Na_Beer_Conc = Salts_in_Na / (f.txtFinalVol.Text + f.txtLossTrub.Text * 0.75) 'Adding in again the amount thats being lost in the whirlpool. That loss is about 75% of the liquid being locked in the HOT and COLD trub
 
         Dim Salts_in_SO4_Mash As Double = f.txtMashWaterAmount.Text * f.txtSO4Mash.Text 'IN mg
         Dim Salts_in_SO4_Sparge As Double = (f.txtSpargeWaterVolume.Text - Tab_Masken) * f.txtSO4.Text 'IN mg
         Dim Salts_in_SO4 As Double = Salts_in_SO4_Mash + Salts_in_SO4_Sparge 'IN mg
-        SO4_Beer_Conc = Salts_in_SO4 / f.txtFinalVol.Text + (f.txtLossTrub.Text * 0.75) 'Adding in again the amount thats being lost in the whirlpool. That loss is about 75% of the liquid being locked in the HOT and COLD trub
+        SO4_Beer_Conc = Salts_in_SO4 / (f.txtFinalVol.Text + f.txtLossTrub.Text * 0.75) 'Adding in again the amount thats being lost in the whirlpool. That loss is about 75% of the liquid being locked in the HOT and COLD trub
     End Function
 
 End Module

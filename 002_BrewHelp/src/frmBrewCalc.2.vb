@@ -276,6 +276,7 @@ Partial Public Class frmBrewCalc
         Dim itemp As String
         ' OG2 is re-read here because this handler can run before txtOG2_TextChanged has set it.
         itemp = txtOG2.Text
+        If itemp = "" Then itemp = "1.050"
         OG2 = itemp.Replace(".", "")
         OG2 = OG2 - 1000
         ' An empty IBU box counts as a tiny non-zero value, not as 0.
@@ -302,15 +303,16 @@ Partial Public Class frmBrewCalc
         ' Each kettle file line is "name<TAB>value". The first line is the diameter and the second
         ' is the height, both in metres.
         brewkettlefile = New StreamReader(KettlePath)
-        ' The array holds only rows 0 and 1, so a kettle file with more than two lines overflows
-        ' it.
+        ' The array holds only rows 0 and 1, so lines without a tab are skipped and reading stops
+        ' after the second row.
         Dim tempArray(1, 1) As String
         Dim arraycounter As Integer = 0
-        Do Until brewkettlefile.EndOfStream
+        Do Until brewkettlefile.EndOfStream Or arraycounter > 1
             Dim tempstring As String
             tempstring = brewkettlefile.ReadLine
             Dim tempArray2() As String
             tempArray2 = Split(tempstring, vbTab)
+            If UBound(tempArray2) < 1 Then Continue Do
             tempArray(arraycounter, 1) = tempArray2(1)
             arraycounter = arraycounter + 1
         Loop
@@ -340,7 +342,9 @@ Partial Public Class frmBrewCalc
         TabCollection.Width = 519
         TabCollection.Height = 310
         Me.ClientSize = TabCollection.ClientSize
+        If (txtNedstik.Text = "") Then Exit Sub
         Nedstik()
+        If (txtEvapBoil.Text = "") Then Exit Sub
         FinalGravity()
 
     End Sub

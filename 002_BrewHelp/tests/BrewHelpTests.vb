@@ -148,6 +148,11 @@ Public Class BrewHelpTests
         form.txtFG.Text = ""
         Assert.Equal("6.3", form.txtABV.Text)
         Assert.Equal("", form.txtFG.Text)
+
+        ' An empty OG box counts as 1.050 for the IBU box too.
+        form.txtOG2.Text = ""
+        form.txtIBU.Text = "30"
+        Assert.Equal("0.6", form.txtBUGU.Text)
     End Sub
 
     <Fact>
@@ -179,11 +184,11 @@ Public Class BrewHelpTests
         Assert.Equal("0", form.txtAddCaCl.Text)
         Assert.Equal("46", form.txtCaMash.Text)
         Assert.Equal("150", form.txtHCO3Mash.Text)
-        Assert.Equal("61", form.txtCaBeer.Text)
-        Assert.Equal("7", form.txtMgBeer.Text)
-        Assert.Equal("36", form.txtClBeer.Text)
-        Assert.Equal("24", form.txtNaBeer.Text)
-        Assert.Equal("14", form.txtSO4Beer.Text)
+        Assert.Equal("58", form.txtCaBeer.Text)
+        Assert.Equal("6", form.txtMgBeer.Text)
+        Assert.Equal("34", form.txtClBeer.Text)
+        Assert.Equal("23", form.txtNaBeer.Text)
+        Assert.Equal("13", form.txtSO4Beer.Text)
         Assert.Equal("0.4", form.txtSO4_to_Cl_ratio.Text)
         Assert.Equal("87", form.txtRA.Text)
         Assert.Equal(Color.Black, form.txtRA.ForeColor)
@@ -203,6 +208,11 @@ Public Class BrewHelpTests
         Assert.True(form.TopMost)
         form.chkOnTop.Checked = False
         Assert.False(form.TopMost)
+
+        ' Running the module's initializer again stands in for its first use with an empty mash
+        ' water box.
+        form.txtMashWaterAmount.Text = ""
+        GetType(RACalculater).TypeInitializer.Invoke(Nothing, Nothing)
     End Sub
 
     <Fact>
@@ -254,6 +264,21 @@ Public Class BrewHelpTests
         form.txtRemainingBoilTime.Text = "30"
         Assert.Equal("1.049", form.txtFinalGravity.Text)
         Assert.Equal("22.1", form.txtCalcFinalVol.Text)
+
+        ' Entering the tab with an empty dipstick box, and a blank line and a third line in the
+        ' kettle file, leave the reading to the two rows.
+        Dim kettlePath = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Kettle.txt")
+        Dim shippedKettle = File.ReadAllText(kettlePath)
+        Try
+            File.WriteAllText(kettlePath, "Diameter" & vbTab & "0.4" & vbLf & vbLf & "Height" & vbTab & "0.4" & vbLf & "Note" & vbTab & "x" & vbLf)
+            form.txtNedstik.Text = ""
+            form.TabCollection.SelectedTab = form.TabAtten
+            form.TabCollection.SelectedTab = form.TabNedstik
+            form.txtNedstik.Text = "30"
+            Assert.Equal("12.6", form.txtLiterUkorrigeret.Text)
+        Finally
+            File.WriteAllText(kettlePath, shippedKettle)
+        End Try
     End Sub
 
     <Fact>
