@@ -129,7 +129,7 @@ namespace ArrayHandler
             }
 
             // Nu beregner vi, antal data felter i den 1-dimensionelle array
-            this.the1dArray = new string[teller - 1 + 1];
+            this.the1dArray = new string[teller];
 
             int i = 0;
             // A new reader over the rewound stream starts with an empty buffer and skips a
@@ -198,7 +198,7 @@ namespace ArrayHandler
             }
 
             // Nu beregner vi, antal data felter i den 2-dimensionelle array
-            this.the2dArray = new string[teller - 1 + 1, 2];
+            this.the2dArray = new string[teller, 2];
 
             int i = 0;
             forstelaes.BaseStream.Seek(0, SeekOrigin.Begin);
@@ -271,7 +271,7 @@ namespace ArrayHandler
             }
 
             // Nu beregner vi, antal data felter i den 3-dimensionelle array
-            this.the3dArray = new string[teller - 1 + 1, 3];
+            this.the3dArray = new string[teller, 3];
 
             int i = 0;
             forstelaes.BaseStream.Seek(0, SeekOrigin.Begin);
@@ -344,7 +344,7 @@ namespace ArrayHandler
             }
 
             // Nu beregner vi, antal data felter i den 4-dimensionelle array
-            this.the4dArray = new string[teller - 1 + 1, 4];
+            this.the4dArray = new string[teller, 4];
 
             int i = 0;
             forstelaes.BaseStream.Seek(0, SeekOrigin.Begin);
@@ -418,7 +418,7 @@ namespace ArrayHandler
             }
 
             // Nu beregner vi, antal data felter i den 5-dimensionelle array
-            this.the5dArray = new string[teller - 1 + 1, 5];
+            this.the5dArray = new string[teller, 5];
 
             int i = 0;
             forstelaes.BaseStream.Seek(0, SeekOrigin.Begin);

@@ -55,10 +55,9 @@ namespace ArrayHandler
             using (SaveFileDialog SaveFileDialogs = new SaveFileDialog())
             if (!SaveWithoutDialogbox)
             {
-                SaveFileDialog genSaveFile = SaveFileDialogs;
-                genSaveFile.InitialDirectory = this.InitialDirectory;
-                genSaveFile.Filter = this.Filter;
-                genSaveFile.FileName = this.FileName;
+                SaveFileDialogs.InitialDirectory = this.InitialDirectory;
+                SaveFileDialogs.Filter = this.Filter;
+                SaveFileDialogs.FileName = this.FileName;
                 if (SaveFileDialogs.ShowDialog() == DialogResult.OK)
                 {
                     this.FileName = SaveFileDialogs.FileName;
@@ -80,7 +79,7 @@ namespace ArrayHandler
                 var writer = new StreamWriter(this.FileName);
 
                 using (writer)
-                for (int i = 0, loopTo = the1dOutputArray.GetUpperBound(0); i <= loopTo; i++)
+                for (int i = 0; i <= the1dOutputArray.GetUpperBound(0); i++)
                 {
                     // A null entry writes an empty line.
                     writer.WriteLine(the1dOutputArray[i]);
@@ -103,10 +102,9 @@ namespace ArrayHandler
             using (SaveFileDialog SaveFileDialogs = new SaveFileDialog())
             if (!SaveWithoutDialogbox)
             {
-                SaveFileDialog genSaveFile = SaveFileDialogs;
-                genSaveFile.InitialDirectory = this.InitialDirectory;
-				genSaveFile.Filter = this.Filter;
-                genSaveFile.FileName = this.FileName;
+                SaveFileDialogs.InitialDirectory = this.InitialDirectory;
+                SaveFileDialogs.Filter = this.Filter;
+                SaveFileDialogs.FileName = this.FileName;
                 if (SaveFileDialogs.ShowDialog() == DialogResult.OK)
                 {
                     this.FileName = SaveFileDialogs.FileName;
@@ -126,7 +124,7 @@ namespace ArrayHandler
                 var writer = new StreamWriter(this.FileName);
 
                 using (writer)
-                for (int i = 0, loopTo = the2dOutputArray.GetUpperBound(0); i <= loopTo; i++)
+                for (int i = 0; i <= the2dOutputArray.GetUpperBound(0); i++)
                 {
                     // Null cells become empty text, so a row of two nulls writes just the
                     // separator.
@@ -150,10 +148,9 @@ namespace ArrayHandler
             using (SaveFileDialog SaveFileDialogs = new SaveFileDialog())
             if (!SaveWithoutDialogbox)
             {
-                SaveFileDialog genSaveFile = SaveFileDialogs;
-                genSaveFile.InitialDirectory = this.InitialDirectory;
-				genSaveFile.Filter = this.Filter;
-                genSaveFile.FileName = this.FileName;
+                SaveFileDialogs.InitialDirectory = this.InitialDirectory;
+                SaveFileDialogs.Filter = this.Filter;
+                SaveFileDialogs.FileName = this.FileName;
                 if (SaveFileDialogs.ShowDialog() == DialogResult.OK)
                 {
                     this.FileName = SaveFileDialogs.FileName;
@@ -173,7 +170,7 @@ namespace ArrayHandler
                 var writer = new StreamWriter(this.FileName);
 
                 using (writer)
-                for (int i = 0, loopTo = the3dOutputArray.GetUpperBound(0); i <= loopTo; i++)
+                for (int i = 0; i <= the3dOutputArray.GetUpperBound(0); i++)
                 {
                     writer.WriteLine(the3dOutputArray[i, 0] + Separator + the3dOutputArray[i, 1] + Separator + the3dOutputArray[i, 2]);
                 }
@@ -194,10 +191,9 @@ namespace ArrayHandler
             using (SaveFileDialog SaveFileDialogs = new SaveFileDialog())
             if (!SaveWithoutDialogbox)
             {
-                SaveFileDialog genSaveFile = SaveFileDialogs;
-                genSaveFile.InitialDirectory = this.InitialDirectory;
-				genSaveFile.Filter = this.Filter;
-                genSaveFile.FileName = this.FileName;
+                SaveFileDialogs.InitialDirectory = this.InitialDirectory;
+                SaveFileDialogs.Filter = this.Filter;
+                SaveFileDialogs.FileName = this.FileName;
                 if (SaveFileDialogs.ShowDialog() == DialogResult.OK)
                 {
                     this.FileName = SaveFileDialogs.FileName;
@@ -217,7 +213,7 @@ namespace ArrayHandler
                 var writer = new StreamWriter(this.FilNavn);
 
                 using (writer)
-                for (int i = 0, loopTo = the4dOutputArray.GetUpperBound(0); i <= loopTo; i++)
+                for (int i = 0; i <= the4dOutputArray.GetUpperBound(0); i++)
                 {
                     writer.WriteLine(the4dOutputArray[i, 0] + Separator + the4dOutputArray[i, 1] + Separator + the4dOutputArray[i, 2] + Separator + the4dOutputArray[i, 3]);
                 }
@@ -238,10 +234,9 @@ namespace ArrayHandler
             using (SaveFileDialog SaveFileDialogs = new SaveFileDialog())
             if (!SaveWithoutDialogbox)
             {
-                SaveFileDialog genSaveFile = SaveFileDialogs;
-                genSaveFile.InitialDirectory = this.InitialDirectory;
-				genSaveFile.Filter = this.Filter;
-                genSaveFile.FileName = this.FileName;
+                SaveFileDialogs.InitialDirectory = this.InitialDirectory;
+                SaveFileDialogs.Filter = this.Filter;
+                SaveFileDialogs.FileName = this.FileName;
                 if (SaveFileDialogs.ShowDialog() == DialogResult.OK)
                 {
                     this.FileName = SaveFileDialogs.FileName;
@@ -260,7 +255,7 @@ namespace ArrayHandler
                 var writer = new StreamWriter(this.FileName);
 
                 using (writer)
-                for (int i = 0, loopTo = the5dOutputArray.GetUpperBound(0); i <= loopTo; i++)
+                for (int i = 0; i <= the5dOutputArray.GetUpperBound(0); i++)
                 {
                     // Output matches what Load5dArray splits, as long as no cell contains the
                     // separator; a cell holding it would shift columns on reload.
