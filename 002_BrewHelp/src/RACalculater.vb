@@ -138,9 +138,8 @@ Module RACalculater
         Dim EndpointpH, EndpointRatio1, EndpointRatio2 As Double
         Dim EndpointDenom, EndpointAlpha0, EndpointAlpha1, EndpointAlpha2 As Double
         EndpointpH = 4.3 'The pH at which the alkalinity is titrated
-        ' This uses the literal 4.3, not EndpointpH, so both must change together.
-        EndpointRatio1 = 10 ^ (4.3 - 6.38)
-        EndpointRatio2 = 10 ^ (4.3 - 10.33)
+        EndpointRatio1 = 10 ^ (EndpointpH - 6.38)
+        EndpointRatio2 = 10 ^ (EndpointpH - 10.33)
         EndpointDenom = 1 + EndpointRatio1 + (EndpointRatio1 * EndpointRatio2)
         EndpointAlpha0 = 1 / EndpointDenom
         EndpointAlpha1 = EndpointRatio1 / EndpointDenom

@@ -330,7 +330,7 @@ Partial Public Class frmBrewCalc
         ' The dipstick reading (cm) is the empty space above the liquid, so the liquid height is
         ' the kettle height minus that reading. For example, diameter 0.5 m, height 0.6 m and
         ' reading 20 cm give π·0.25²·0.4 = 0.0785 m³.
-        rumfangLiter = PI * (kettleDiameter / 2) ^ 2 * (kettleheigth - (txtNedstik.Text / 100))
+        rumfangLiter = PI * (kettleDiameter / 2) ^ 2 * kettleheigth_korrigeret
 
         ' Cubic metres times 1000 gives litres, so 0.0785 m³ shows as 78.5.
         txtLiterUkorrigeret.Text = Round(rumfangLiter * 1000, 1).ToString
