@@ -218,8 +218,6 @@ namespace ArrayHandler
                 i++;
             }
 
-            forstelaes.Close();
-            forstelaes.Dispose();
             LaesLinje = "";
             Mellems = new string[1];
 
@@ -291,8 +289,6 @@ namespace ArrayHandler
                 i++;
             }
 
-            forstelaes.Close();
-            forstelaes.Dispose();
             LaesLinje = "";
             Mellems = new string[1];
 
@@ -365,8 +361,6 @@ namespace ArrayHandler
                 i++;
             }
 
-            forstelaes.Close();
-            forstelaes.Dispose();
             LaesLinje = "";
             Mellems = new string[1];
 
@@ -439,8 +433,6 @@ namespace ArrayHandler
                 i++;
             }
 
-            forstelaes.Close();
-            forstelaes.Dispose();
             LaesLinje = "";
             Mellems = new string[1];
 

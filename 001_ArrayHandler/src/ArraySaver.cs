@@ -84,9 +84,6 @@ namespace ArrayHandler
                     // A null entry writes an empty line.
                     writer.WriteLine(the1dOutputArray[i]);
                 }
-
-                writer.Close();
-                writer.Dispose();
 				
                 this.the1dOutputArray = new string[1];
             }
@@ -130,9 +127,6 @@ namespace ArrayHandler
                     // separator.
                     writer.WriteLine(the2dOutputArray[i, 0] + Separator + the2dOutputArray[i, 1]);
                 }
-
-                writer.Close();
-                writer.Dispose();
 				
                 this.the2dOutputArray = new string[1, 2];
             }
@@ -174,9 +168,6 @@ namespace ArrayHandler
                 {
                     writer.WriteLine(the3dOutputArray[i, 0] + Separator + the3dOutputArray[i, 1] + Separator + the3dOutputArray[i, 2]);
                 }
-
-                writer.Close();
-                writer.Dispose();
                 
 				this.the3dOutputArray = new string[1, 3];
             }
@@ -217,9 +208,6 @@ namespace ArrayHandler
                 {
                     writer.WriteLine(the4dOutputArray[i, 0] + Separator + the4dOutputArray[i, 1] + Separator + the4dOutputArray[i, 2] + Separator + the4dOutputArray[i, 3]);
                 }
-
-                writer.Close();
-                writer.Dispose();
 				
                 this.the4dOutputArray = new string[1, 4];
             }
@@ -261,9 +249,6 @@ namespace ArrayHandler
                     // separator; a cell holding it would shift columns on reload.
                     writer.WriteLine(the5dOutputArray[i, 0] + Separator + the5dOutputArray[i, 1] + Separator + the5dOutputArray[i, 2] + Separator + the5dOutputArray[i, 3] + Separator + the5dOutputArray[i, 4]);
                 }
-
-                writer.Close();
-                writer.Dispose();
 				
                 this.the5dOutputArray = new string[1, 5];
             }
