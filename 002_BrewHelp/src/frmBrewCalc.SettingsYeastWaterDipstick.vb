@@ -342,10 +342,7 @@ Partial Public Class frmBrewCalc
         TabCollection.Width = 519
         TabCollection.Height = 310
         Me.ClientSize = TabCollection.ClientSize
-        If (txtNedstik.Text = "") Then Exit Sub
-        Nedstik()
-        If (txtEvapBoil.Text = "") Then Exit Sub
-        FinalGravity()
+        txtNedstik_TextChanged(sender, e)
 
     End Sub
 
